@@ -200,7 +200,6 @@ Public Class ダイアログプロパティ_布袋
 
         ' The chosen index is stored in 0-9 form; a cancelled dialog leaves the hatch as it was.
         If ダイアログ.OKです Then
-            変更しました = True
             仮布袋.図形情報くん.ハッチ種0から9 = ダイアログ.選択idx
             画面更新()
         End If

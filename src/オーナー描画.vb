@@ -36,7 +36,8 @@ Public Module オーナー描画
             If 線 = 種線アプリ選択.B点線 Then ペン.DashStyle = Drawing2D.DashStyle.Dot
             If 線 = 種線アプリ選択.B破線 Then ペン.DashStyle = Drawing2D.DashStyle.Dash
             描.Clear(Color.White)
-            描.DrawLine(ペン, 4, 絵.Height \ 2, 絵.Width - 4, 絵.Height \ 2)
+            ' Drawn low, so the control's text stays readable above it.
+            描.DrawLine(ペン, 4, 絵.Height * 3 \ 4, 絵.Width - 4, 絵.Height * 3 \ 4)
         End Using
         Return 絵
     End Function

@@ -39,6 +39,7 @@ Partial Class ダイアログ_作成期間
         '
         'D開始日
         '
+        Me.D開始日.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.D開始日.Location = New System.Drawing.Point(70, 12)
         Me.D開始日.Name = "D開始日"
         Me.D開始日.Size = New System.Drawing.Size(140, 19)
@@ -55,6 +56,7 @@ Partial Class ダイアログ_作成期間
         '
         'D終了日
         '
+        Me.D終了日.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.D終了日.Location = New System.Drawing.Point(70, 42)
         Me.D終了日.Name = "D終了日"
         Me.D終了日.Size = New System.Drawing.Size(140, 19)

@@ -47,14 +47,14 @@ Partial Class ダイアログプロパティ_テキスト情報
         Me.T文字.Location = New System.Drawing.Point(12, 30)
         Me.T文字.Multiline = True
         Me.T文字.Name = "T文字"
-        Me.T文字.Size = New System.Drawing.Size(160, 60)
+        Me.T文字.Size = New System.Drawing.Size(146, 60)
         Me.T文字.TabIndex = 1
         '
         'Bフォント
         '
         Me.Bフォント.Location = New System.Drawing.Point(12, 98)
         Me.Bフォント.Name = "Bフォント"
-        Me.Bフォント.Size = New System.Drawing.Size(160, 28)
+        Me.Bフォント.Size = New System.Drawing.Size(146, 28)
         Me.Bフォント.TabIndex = 2
         Me.Bフォント.Text = "フォントと色"
         Me.Bフォント.UseVisualStyleBackColor = True
@@ -63,7 +63,7 @@ Partial Class ダイアログプロパティ_テキスト情報
         '
         Me.B全体フォント.Location = New System.Drawing.Point(12, 132)
         Me.B全体フォント.Name = "B全体フォント"
-        Me.B全体フォント.Size = New System.Drawing.Size(160, 28)
+        Me.B全体フォント.Size = New System.Drawing.Size(146, 28)
         Me.B全体フォント.TabIndex = 3
         Me.B全体フォント.Text = "全ての文字のフォント"
         Me.B全体フォント.UseVisualStyleBackColor = True
@@ -72,16 +72,16 @@ Partial Class ダイアログプロパティ_テキスト情報
         '
         Me.BTNOK.Location = New System.Drawing.Point(12, 172)
         Me.BTNOK.Name = "BTNOK"
-        Me.BTNOK.Size = New System.Drawing.Size(79, 31)
+        Me.BTNOK.Size = New System.Drawing.Size(70, 31)
         Me.BTNOK.TabIndex = 4
         Me.BTNOK.Text = "OK"
         Me.BTNOK.UseVisualStyleBackColor = True
         '
         'BTNキャンセル
         '
-        Me.BTNキャンセル.Location = New System.Drawing.Point(95, 172)
+        Me.BTNキャンセル.Location = New System.Drawing.Point(88, 172)
         Me.BTNキャンセル.Name = "BTNキャンセル"
-        Me.BTNキャンセル.Size = New System.Drawing.Size(77, 31)
+        Me.BTNキャンセル.Size = New System.Drawing.Size(70, 31)
         Me.BTNキャンセル.TabIndex = 5
         Me.BTNキャンセル.Text = "キャンセル"
         Me.BTNキャンセル.UseVisualStyleBackColor = True

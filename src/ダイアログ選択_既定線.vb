@@ -16,7 +16,7 @@ Public Class ダイアログ選択_既定線
         For Each 線 As 宣言.種線アプリ選択 In [Enum].GetValues(GetType(宣言.種線アプリ選択))
             Dim 箱 As New CheckBox With {.Appearance = Appearance.Button, .BackColor = Color.White,
                 .Cursor = Cursors.Hand, .FlatStyle = FlatStyle.Flat, .Size = New Size(174, 40),
-                .Tag = 線, .Text = 線.ToString.Substring(1), .TextAlign = ContentAlignment.TopCenter}
+                .Tag = 線, .Text = 線.ToString.Substring(1)}
             箱.FlatAppearance.MouseOverBackColor = Color.Yellow
             If 線 = 初期値 Then 箱.FlatAppearance.BorderColor = Color.Red
             オーナー描画.画面線描画チェックボックス(箱, 線, Color.Empty)

@@ -130,6 +130,26 @@ Public Class 規則テスト
     End Sub
 
     <Fact>
+    Sub プロパティの全体フォント変更は写しを捨てて閉じフォントを選ばせる()
+        Using 画面 As New _MForm
+            画面.工程追加()
+            Dim 元 As 布袋クラス = 画面.親父.工程要素くん.布袋リスト(0)
+            Dim 見た = 操作しながら(Sub() 画面.プロパティ表示(0),
+                                    Sub(窓)
+                                        If TypeOf 窓 Is ダイアログプロパティ_テキスト情報 Then
+                                            DirectCast(窓, ダイアログプロパティ_テキスト情報).B全体フォント.PerformClick()
+                                        ElseIf TypeOf 窓 Is ダイアログプロパティ_布袋 Then
+                                            DirectCast(窓, ダイアログプロパティ_布袋).R起点円_半円引出.Checked = True
+                                            押す(DirectCast(窓, ダイアログプロパティ_布袋).Chサブ文字)
+                                        End If
+                                    End Sub)
+            Assert.Equal(3, 見た.Count)
+            Assert.StartsWith("Font", 見た(2))
+            Assert.Same(元, 画面.親父.工程要素くん.布袋リスト(0))
+        End Using
+    End Sub
+
+    <Fact>
     Sub プロパティはバー以外の形状変更を断り線選択は1で工程線2で枠線に書く()
         Dim 親父 As New 親父クラス
         Dim 矢 As New ダイアログプロパティ_布袋(親父, New 布袋クラス With {.布種類 = 布種.矢1})

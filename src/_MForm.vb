@@ -81,6 +81,7 @@ Public Class _MForm
                 End If
             End Using
         End If
+        ダイアログ.Dispose()
         一覧更新()
     End Sub
 
@@ -109,8 +110,11 @@ Public Class _MForm
             ダイアログ.ShowDialog(Me)
             If ダイアログ.印刷範囲編集する Then
                 動作ログ追加("作成期間の設定")
-                Call New ダイアログ_作成期間(親父).ShowDialog(Me)
+                Using 期間画面 As New ダイアログ_作成期間(親父)
+                    期間画面.ShowDialog(Me)
+                End Using
             End If
+            ダイアログ.Dispose()
         Loop While ダイアログ.印刷範囲編集する
     End Sub
 
@@ -122,6 +126,7 @@ Public Class _MForm
             パレット.親父更新(親父)
             パレット.画面更新()
         End If
+        ダイアログ.Dispose()
     End Sub
 
     Private Sub Bペンパレット_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bペンパレット.Click

@@ -207,6 +207,7 @@ Public Class ダイアログプロパティ_布袋
         If ダイアログ.標準設定変更する Then
             MsgBox("標準ハッチ設定の変更は、上のツールバーの設定変更より設定してください")
         End If
+        ダイアログ.Dispose()
     End Sub
 
     Private Sub Ch線色_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ch線色.MouseDown
@@ -246,6 +247,7 @@ Public Class ダイアログプロパティ_布袋
             End Select
             画面更新()
         End If
+        既定仮線画面.Dispose()
     End Sub
 
     Private Sub L1普通_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ch工程線.MouseDown
@@ -284,6 +286,7 @@ Public Class ダイアログプロパティ_布袋
             全体フォント変更する = True
             Me.Close()
         End If
+        仮文字ダイアログ.Dispose()
 
     End Sub
 
@@ -306,6 +309,7 @@ Public Class ダイアログプロパティ_布袋
             全体フォント変更する = True
             Me.Close()
         End If
+        仮文字ダイアログ.Dispose()
 
     End Sub
 
@@ -359,6 +363,7 @@ Public Class ダイアログプロパティ_布袋
             仮布袋.布種類 = ダイアログ.結果
             画面更新()
         End If
+        ダイアログ.Dispose()
 
 
     End Sub

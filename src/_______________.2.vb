@@ -75,6 +75,7 @@ Public Class ダイアログ_よく使う線の線設定
             End Select
             画面更新()
         End If
+        dlg.Dispose()
     End Sub
     
     Private Sub L1普通_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1普通.MouseDown

@@ -23,7 +23,11 @@ Public Class ダイアログ選択_ペンパレット
 
         ' Each label holds its list index, so every label is rebuilt after a removal to keep those
         ' indices matching list positions.
+        Dim 旧ラベル As Control() = Fパネル.Controls.Cast(Of Control).ToArray()
         Fパネル.Controls.Clear()
+        For Each 旧 As Control In 旧ラベル
+            旧.Dispose()
+        Next
 
         For i As Integer = 0 To 参リスト.Count - 1
             Dim 加 As パターンクラス = 参リスト(i)

@@ -34,30 +34,23 @@ Public Class ダイアログ_よく使う線の線設定
     End Sub
     
     ''' <summary>
-    ''' idx follows the numbering of the 基本線 fields (1, 3, 4, 5, 6), and picks the preview label and
-    ''' the working value together.
+    ''' idx follows the numbering of the 基本線 fields (1, 3, 4, 5, 6).
     ''' </summary>
     Public Sub 線選択(ByVal idx As Integer)
-        Dim l As Label
-        Dim cp As 宣言.種線アプリ選択
+        Dim 旧線 As 宣言.種線アプリ選択
         Select Case idx
             Case 1
-                l = Me.L1普通
-                cp = 仮設定.基本線1普通
+                旧線 = 仮設定.基本線1普通
             Case 3
-                l = Me.L3点線
-                cp = 仮設定.基本線3点線
+                旧線 = 仮設定.基本線3点線
             Case 4
-                l = Me.L4バー
-                cp = 仮設定.基本線4バー
+                旧線 = 仮設定.基本線4バー
             Case 5
-                l = Me.L5連結
-                cp = 仮設定.基本線5連結
+                旧線 = 仮設定.基本線5連結
             Case 6
-                l = Me.L6端部円
-                cp = 仮設定.基本線6端部円
+                旧線 = 仮設定.基本線6端部円
         End Select
-        Dim dlg As New ダイアログ選択_既定線(参親父, cp)
+        Dim dlg As New ダイアログ選択_既定線(参親父, 旧線)
         dlg.ShowDialog()
         ' A cancelled chooser leaves the working copy and previews untouched.
         If dlg.変更しました Then

@@ -113,22 +113,22 @@ Public Class ダイアログ_印刷用紙と行列サイズ
         画面更新()
     End Sub
 
-    Private Sub RA14ヨコ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA4タテ.MouseDown
+    Private Sub RA4タテ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA4タテ.MouseDown
         参アプリ.帳票設定_用紙サイズ = 宣言.種用紙サイズ.A4タテ
         画面更新()
     End Sub
 
-    Private Sub RA13ヨコ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA3タテ.MouseDown
+    Private Sub RA3タテ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA3タテ.MouseDown
         参アプリ.帳票設定_用紙サイズ = 宣言.種用紙サイズ.A3タテ
         画面更新()
     End Sub
 
-    Private Sub RA12ヨコ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA2タテ.MouseDown
+    Private Sub RA2タテ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA2タテ.MouseDown
         参アプリ.帳票設定_用紙サイズ = 宣言.種用紙サイズ.A2タテ
         画面更新()
     End Sub
 
-    Private Sub RA11ヨコ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA1タテ.MouseDown
+    Private Sub RA1タテ_MouseDown(sender As Object, e As MouseEventArgs) Handles RA1タテ.MouseDown
         参アプリ.帳票設定_用紙サイズ = 宣言.種用紙サイズ.A1タテ
         画面更新()
     End Sub

@@ -250,7 +250,7 @@ Public Class ダイアログプロパティ_布袋
         既定仮線画面.Dispose()
     End Sub
 
-    Private Sub L1普通_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ch工程線.MouseDown
+    Private Sub Ch工程線_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Ch工程線.MouseDown
         線選択(1)
     End Sub
 
@@ -260,8 +260,7 @@ Public Class ダイアログプロパティ_布袋
 
     Private Sub Chメイン文字_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chメイン文字.MouseDown
 
-        Dim 仮変数 As テキスト情報クラス = 仮布袋.図形情報くん.文字情報上
-        Dim 仮文字ダイアログ As New ダイアログプロパティ_テキスト情報(参親父, 仮変数)
+        Dim 仮文字ダイアログ As New ダイアログプロパティ_テキスト情報(参親父, 仮布袋.図形情報くん.文字情報上)
 
         ' For 工程 items the text dialog is narrowed and its base-point style hidden; 図形 items get
         ' the full dialog.
@@ -292,8 +291,7 @@ Public Class ダイアログプロパティ_布袋
 
     Private Sub Chサブ文字_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Chサブ文字.MouseDown
 
-        Dim 仮変数 As テキスト情報クラス = 仮布袋.図形情報くん.文字情報下
-        Dim 仮文字ダイアログ As New ダイアログプロパティ_テキスト情報(参親父, 仮変数)
+        Dim 仮文字ダイアログ As New ダイアログプロパティ_テキスト情報(参親父, 仮布袋.図形情報くん.文字情報下)
 
         仮文字ダイアログ.Width = 200
         仮文字ダイアログ.基点スタイル消す()

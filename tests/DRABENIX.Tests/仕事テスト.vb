@@ -1,5 +1,5 @@
 ''' <summary>
-''' One test for each job, from the main window as the program builds it.
+''' One test for each thing the program does, from the main window as the program builds it.
 ''' </summary>
 Public Class 仕事テスト
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The rules the jobs rest on, grouped by the part that holds them.
+''' The rules that the program's work rests on, grouped by the part that holds them.
 ''' </summary>
 Public Class 規則テスト
 
